@@ -1,0 +1,303 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Notepad_ita
+    Inherits System.Windows.Forms.Form
+
+    'Form esegue l'override del metodo Dispose per pulire l'elenco dei componenti.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Richiesto da Progettazione Windows Form
+    Private components As System.ComponentModel.IContainer
+
+    'NOTA: la procedura che segue è richiesta da Progettazione Windows Form
+    'Può essere modificata in Progettazione Windows Form.  
+    'Non modificarla mediante l'editor del codice.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Notepad_ita))
+        Me.barraapp = New System.Windows.Forms.ToolStrip()
+        Me.ApriToolStripButton = New System.Windows.Forms.ToolStripDropDownButton()
+        Me.OpenFileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.OpenEncryptedFileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SalvaToolStripButton = New System.Windows.Forms.ToolStripDropDownButton()
+        Me.SaveAsTextToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SaveAsEncryptedTextToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.StampaToolStripButton = New System.Windows.Forms.ToolStripButton()
+        Me.closebott = New System.Windows.Forms.ToolStripButton()
+        Me.toolStripSeparator = New System.Windows.Forms.ToolStripSeparator()
+        Me.ToolStripButton = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
+        Me.optbott = New System.Windows.Forms.ToolStripSplitButton()
+        Me.ChangeFontToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ChangeBackColorToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ChangeColorOfTextToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator()
+        Me.maxbott = New System.Windows.Forms.ToolStripButton()
+        Me.normbott = New System.Windows.Forms.ToolStripButton()
+        Me.lbltitolo = New System.Windows.Forms.ToolStripLabel()
+        Me.txtnote = New System.Windows.Forms.TextBox()
+        Me.openfile = New System.Windows.Forms.OpenFileDialog()
+        Me.savefile = New System.Windows.Forms.SaveFileDialog()
+        Me.fontdialog = New System.Windows.Forms.FontDialog()
+        Me.colortextdiag = New System.Windows.Forms.ColorDialog()
+        Me.backdiag = New System.Windows.Forms.ColorDialog()
+        Me.anteprimastampa = New System.Windows.Forms.PrintPreviewDialog()
+        Me.testo = New System.Drawing.Printing.PrintDocument()
+        Me.barraapp.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'barraapp
+        '
+        Me.barraapp.BackColor = System.Drawing.Color.White
+        Me.barraapp.Font = New System.Drawing.Font("Calibri", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.barraapp.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ApriToolStripButton, Me.SalvaToolStripButton, Me.StampaToolStripButton, Me.closebott, Me.toolStripSeparator, Me.ToolStripButton, Me.ToolStripSeparator1, Me.optbott, Me.lbltitolo})
+        Me.barraapp.Location = New System.Drawing.Point(0, 0)
+        Me.barraapp.Name = "barraapp"
+        Me.barraapp.RenderMode = System.Windows.Forms.ToolStripRenderMode.System
+        Me.barraapp.Size = New System.Drawing.Size(736, 25)
+        Me.barraapp.TabIndex = 0
+        '
+        'ApriToolStripButton
+        '
+        Me.ApriToolStripButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.ApriToolStripButton.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OpenFileToolStripMenuItem, Me.OpenEncryptedFileToolStripMenuItem})
+        Me.ApriToolStripButton.Image = CType(resources.GetObject("ApriToolStripButton.Image"), System.Drawing.Image)
+        Me.ApriToolStripButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.ApriToolStripButton.Name = "ApriToolStripButton"
+        Me.ApriToolStripButton.Size = New System.Drawing.Size(29, 22)
+        Me.ApriToolStripButton.Text = "&Apri"
+        '
+        'OpenFileToolStripMenuItem
+        '
+        Me.OpenFileToolStripMenuItem.Name = "OpenFileToolStripMenuItem"
+        Me.OpenFileToolStripMenuItem.Size = New System.Drawing.Size(176, 22)
+        Me.OpenFileToolStripMenuItem.Text = "Apri File"
+        '
+        'OpenEncryptedFileToolStripMenuItem
+        '
+        Me.OpenEncryptedFileToolStripMenuItem.Name = "OpenEncryptedFileToolStripMenuItem"
+        Me.OpenEncryptedFileToolStripMenuItem.Size = New System.Drawing.Size(176, 22)
+        Me.OpenEncryptedFileToolStripMenuItem.Text = "Apri file criptato"
+        '
+        'SalvaToolStripButton
+        '
+        Me.SalvaToolStripButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.SalvaToolStripButton.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SaveAsTextToolStripMenuItem, Me.SaveAsEncryptedTextToolStripMenuItem})
+        Me.SalvaToolStripButton.Image = CType(resources.GetObject("SalvaToolStripButton.Image"), System.Drawing.Image)
+        Me.SalvaToolStripButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.SalvaToolStripButton.Name = "SalvaToolStripButton"
+        Me.SalvaToolStripButton.Size = New System.Drawing.Size(29, 22)
+        Me.SalvaToolStripButton.Text = "&Salva"
+        '
+        'SaveAsTextToolStripMenuItem
+        '
+        Me.SaveAsTextToolStripMenuItem.Name = "SaveAsTextToolStripMenuItem"
+        Me.SaveAsTextToolStripMenuItem.Size = New System.Drawing.Size(231, 22)
+        Me.SaveAsTextToolStripMenuItem.Text = "Salva come testo"
+        '
+        'SaveAsEncryptedTextToolStripMenuItem
+        '
+        Me.SaveAsEncryptedTextToolStripMenuItem.Name = "SaveAsEncryptedTextToolStripMenuItem"
+        Me.SaveAsEncryptedTextToolStripMenuItem.Size = New System.Drawing.Size(231, 22)
+        Me.SaveAsEncryptedTextToolStripMenuItem.Text = "Salva come testo criptato"
+        '
+        'StampaToolStripButton
+        '
+        Me.StampaToolStripButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.StampaToolStripButton.Image = CType(resources.GetObject("StampaToolStripButton.Image"), System.Drawing.Image)
+        Me.StampaToolStripButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.StampaToolStripButton.Name = "StampaToolStripButton"
+        Me.StampaToolStripButton.Size = New System.Drawing.Size(23, 22)
+        Me.StampaToolStripButton.Text = "&Stampa"
+        '
+        'closebott
+        '
+        Me.closebott.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.closebott.Enabled = False
+        Me.closebott.Image = Global.browserselrozo.My.Resources.Resources.Cancella
+        Me.closebott.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.closebott.Name = "closebott"
+        Me.closebott.Size = New System.Drawing.Size(23, 22)
+        Me.closebott.Text = "Chiudi documento"
+        '
+        'toolStripSeparator
+        '
+        Me.toolStripSeparator.Name = "toolStripSeparator"
+        Me.toolStripSeparator.Size = New System.Drawing.Size(6, 25)
+        '
+        'ToolStripButton
+        '
+        Me.ToolStripButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.ToolStripButton.Image = Global.browserselrozo.My.Resources.Resources.LogoGrande
+        Me.ToolStripButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.ToolStripButton.Name = "ToolStripButton"
+        Me.ToolStripButton.Size = New System.Drawing.Size(23, 22)
+        Me.ToolStripButton.Text = "Chiudi e Ritorna"
+        '
+        'ToolStripSeparator1
+        '
+        Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
+        Me.ToolStripSeparator1.Size = New System.Drawing.Size(6, 25)
+        '
+        'optbott
+        '
+        Me.optbott.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.optbott.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ChangeFontToolStripMenuItem, Me.ChangeBackColorToolStripMenuItem, Me.ChangeColorOfTextToolStripMenuItem, Me.ToolStripSeparator2, Me.maxbott, Me.normbott})
+        Me.optbott.Image = CType(resources.GetObject("optbott.Image"), System.Drawing.Image)
+        Me.optbott.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.optbott.Name = "optbott"
+        Me.optbott.Size = New System.Drawing.Size(72, 22)
+        Me.optbott.Text = "Opzioni"
+        '
+        'ChangeFontToolStripMenuItem
+        '
+        Me.ChangeFontToolStripMenuItem.Name = "ChangeFontToolStripMenuItem"
+        Me.ChangeFontToolStripMenuItem.Size = New System.Drawing.Size(225, 22)
+        Me.ChangeFontToolStripMenuItem.Text = "Cambia Carattere"
+        '
+        'ChangeBackColorToolStripMenuItem
+        '
+        Me.ChangeBackColorToolStripMenuItem.Name = "ChangeBackColorToolStripMenuItem"
+        Me.ChangeBackColorToolStripMenuItem.Size = New System.Drawing.Size(225, 22)
+        Me.ChangeBackColorToolStripMenuItem.Text = "Cambia colore di sfondo"
+        '
+        'ChangeColorOfTextToolStripMenuItem
+        '
+        Me.ChangeColorOfTextToolStripMenuItem.Name = "ChangeColorOfTextToolStripMenuItem"
+        Me.ChangeColorOfTextToolStripMenuItem.Size = New System.Drawing.Size(225, 22)
+        Me.ChangeColorOfTextToolStripMenuItem.Text = "Cambia colore di testo"
+        '
+        'ToolStripSeparator2
+        '
+        Me.ToolStripSeparator2.Name = "ToolStripSeparator2"
+        Me.ToolStripSeparator2.Size = New System.Drawing.Size(222, 6)
+        '
+        'maxbott
+        '
+        Me.maxbott.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.maxbott.Image = CType(resources.GetObject("maxbott.Image"), System.Drawing.Image)
+        Me.maxbott.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.maxbott.Name = "maxbott"
+        Me.maxbott.Size = New System.Drawing.Size(79, 22)
+        Me.maxbott.Text = "Ingrandisci"
+        '
+        'normbott
+        '
+        Me.normbott.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.normbott.Enabled = False
+        Me.normbott.Image = CType(resources.GetObject("normbott.Image"), System.Drawing.Image)
+        Me.normbott.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.normbott.Name = "normbott"
+        Me.normbott.Size = New System.Drawing.Size(50, 22)
+        Me.normbott.Text = "Riduci"
+        '
+        'lbltitolo
+        '
+        Me.lbltitolo.Name = "lbltitolo"
+        Me.lbltitolo.Size = New System.Drawing.Size(0, 22)
+        '
+        'txtnote
+        '
+        Me.txtnote.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.txtnote.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.txtnote.Location = New System.Drawing.Point(0, 25)
+        Me.txtnote.Margin = New System.Windows.Forms.Padding(4)
+        Me.txtnote.Multiline = True
+        Me.txtnote.Name = "txtnote"
+        Me.txtnote.Size = New System.Drawing.Size(736, 645)
+        Me.txtnote.TabIndex = 1
+        '
+        'openfile
+        '
+        Me.openfile.Filter = resources.GetString("openfile.Filter")
+        Me.openfile.Title = "Open a Text File"
+        '
+        'savefile
+        '
+        Me.savefile.Filter = resources.GetString("savefile.Filter")
+        Me.savefile.Title = "Save as..."
+        '
+        'fontdialog
+        '
+        Me.fontdialog.Color = System.Drawing.SystemColors.ControlText
+        '
+        'colortextdiag
+        '
+        Me.colortextdiag.AnyColor = True
+        Me.colortextdiag.FullOpen = True
+        '
+        'backdiag
+        '
+        Me.backdiag.AnyColor = True
+        Me.backdiag.FullOpen = True
+        '
+        'anteprimastampa
+        '
+        Me.anteprimastampa.AutoScrollMargin = New System.Drawing.Size(0, 0)
+        Me.anteprimastampa.AutoScrollMinSize = New System.Drawing.Size(0, 0)
+        Me.anteprimastampa.ClientSize = New System.Drawing.Size(400, 300)
+        Me.anteprimastampa.Document = Me.testo
+        Me.anteprimastampa.Enabled = True
+        Me.anteprimastampa.Icon = CType(resources.GetObject("anteprimastampa.Icon"), System.Drawing.Icon)
+        Me.anteprimastampa.Name = "anteprimastampa"
+        Me.anteprimastampa.Visible = False
+        '
+        'testo
+        '
+        '
+        'Notepad_ita
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(8.0!, 18.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(736, 670)
+        Me.Controls.Add(Me.txtnote)
+        Me.Controls.Add(Me.barraapp)
+        Me.Font = New System.Drawing.Font("Calibri", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
+        Me.Margin = New System.Windows.Forms.Padding(4)
+        Me.Name = "Notepad_ita"
+        Me.ShowIcon = False
+        Me.Text = "Notepad Selrozo"
+        Me.barraapp.ResumeLayout(False)
+        Me.barraapp.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents barraapp As System.Windows.Forms.ToolStrip
+    Friend WithEvents ApriToolStripButton As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents OpenFileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpenEncryptedFileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SalvaToolStripButton As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents SaveAsTextToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveAsEncryptedTextToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents closebott As System.Windows.Forms.ToolStripButton
+    Friend WithEvents toolStripSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents txtnote As System.Windows.Forms.TextBox
+    Friend WithEvents openfile As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents ToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents savefile As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents StampaToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents optbott As System.Windows.Forms.ToolStripSplitButton
+    Friend WithEvents ChangeFontToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents normbott As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ChangeBackColorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ChangeColorOfTextToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents maxbott As System.Windows.Forms.ToolStripButton
+    Friend WithEvents fontdialog As System.Windows.Forms.FontDialog
+    Friend WithEvents colortextdiag As System.Windows.Forms.ColorDialog
+    Friend WithEvents backdiag As System.Windows.Forms.ColorDialog
+    Friend WithEvents anteprimastampa As System.Windows.Forms.PrintPreviewDialog
+    Friend WithEvents testo As System.Drawing.Printing.PrintDocument
+    Friend WithEvents lbltitolo As System.Windows.Forms.ToolStripLabel
+End Class

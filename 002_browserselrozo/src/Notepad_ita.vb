@@ -1,0 +1,162 @@
+Public Class Notepad_ita
+
+
+    Private Sub OpenFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenFileToolStripMenuItem.Click
+        Dim testoTemporaneo As String = ""
+        If openfile.ShowDialog = Windows.Forms.DialogResult.OK Then
+            Try
+                testoTemporaneo = My.Computer.FileSystem.ReadAllText(openfile.FileName)
+                txtnote.Text = testoTemporaneo
+                Me.Text = "Notepad Selrozo - " & openfile.FileName
+                lbltitolo.Text = openfile.FileName
+                txtnote.Enabled = True
+                closebott.Enabled = True
+                OpenFileToolStripMenuItem.Enabled = False
+
+            Catch exx As Exception
+                'caso un bel messaggio di errore
+                MsgBox("Errore: " & vbNewLine & exx.Message, MsgBoxStyle.Exclamation)
+            End Try
+        End If
+
+    End Sub
+
+    Private Sub closebott_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles closebott.Click
+        txtnote.Text = ""
+        closebott.Enabled = False
+        OpenFileToolStripMenuItem.Enabled = True
+        OpenEncryptedFileToolStripMenuItem.Enabled = True
+        lbltitolo.Text = ""
+    End Sub
+
+    Private Sub OpenEncryptedFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenEncryptedFileToolStripMenuItem.Click
+
+        Dim testoTemporaneo As String = ""
+        If openfile.ShowDialog = Windows.Forms.DialogResult.OK Then
+            Try
+                Dim cod As String
+                cod = InputBox("Inserisci codice di protezione")
+                If cod = "" Then Exit Sub
+                Dim codshort As Short
+                codshort = cod
+                Dim doccripplet As String
+                doccripplet = My.Computer.FileSystem.ReadAllText(openfile.FileName)
+                doccripplet = doccripplet.Trim()
+                Dim arra() As String = doccripplet.Split(" ")
+                Dim c, t As Short
+                Dim cripplet As Char
+                For c = 0 To arra.Length - 1
+                    t = arra(c)
+                    cripplet = Chr(t Xor codshort)
+                    testoTemporaneo = testoTemporaneo & cripplet
+                Next
+                txtnote.Text = testoTemporaneo
+                Me.Text = "Notepad Selrozo - " & openfile.FileName & " [ENC]"
+                lbltitolo.Text = openfile.FileName & " [ENC]"
+                txtnote.Select(0, 0)
+                txtnote.Enabled = True
+                closebott.Enabled = True
+                OpenEncryptedFileToolStripMenuItem.Enabled = False
+            Catch exx As Exception
+                'caso un bel messaggio di errore
+                MsgBox("Errore: " & vbNewLine & exx.Message, MsgBoxStyle.Exclamation)
+            End Try
+        End If
+    End Sub
+
+    Private Sub SaveAsEncryptedTextToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveAsEncryptedTextToolStripMenuItem.Click
+        If savefile.ShowDialog = Windows.Forms.DialogResult.OK Then
+            Dim infile As System.IO.StreamWriter = Nothing
+            Try
+                Dim cod As String
+                cod = InputBox("Inserisci codice di protezione")
+                If cod = "" Then Exit Sub
+                Dim codshort As Short
+                codshort = cod
+                Dim n, i As Short
+                n = txtnote.Text.Length
+                infile = My.Computer.FileSystem.OpenTextFileWriter(savefile.FileName, False)
+                Dim gech As Char
+                For i = 0 To n - 1
+                    gech = txtnote.Text.Substring(i, 1)
+                    infile.Write(Asc(gech) Xor codshort)
+                    infile.Write(" ")
+                Next
+                closebott.Enabled = True
+            Catch exx As Exception
+                MsgBox("Errore: " & vbNewLine & exx.Message, MsgBoxStyle.Exclamation)
+            Finally
+                If infile IsNot Nothing Then
+                    infile.Close()
+                End If
+            End Try
+        End If
+    End Sub
+
+    Private Sub StampaToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StampaToolStripButton.Click
+        anteprimastampa.ShowDialog()
+    End Sub
+
+    Private Sub SaveAsTextToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveAsTextToolStripMenuItem.Click
+        If savefile.ShowDialog = Windows.Forms.DialogResult.OK Then
+            My.Computer.FileSystem.WriteAllText(savefile.FileName, txtnote.Text, False)
+        End If
+    End Sub
+
+    Private Sub maxbott_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.WindowState = FormWindowState.Maximized
+        maxbott.Enabled = False
+        normbott.Enabled = True
+
+    End Sub
+
+    Private Sub normbott_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.WindowState = FormWindowState.Normal
+        normbott.Enabled = False 'prendiamo ben nota di disattivare il pulsante che ci porta in quella modalità
+        maxbott.Enabled = True 'ora attiviamo il pulsante che ci porta in modalita' ingrandita
+
+    End Sub
+
+    Private Sub ChangeFontToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChangeFontToolStripMenuItem.Click
+        fontdialog.ShowDialog()
+        txtnote.Font = fontdialog.Font
+        barraapp.Font = txtnote.Font
+
+    End Sub
+
+    Private Sub ChangeBackColorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChangeBackColorToolStripMenuItem.Click
+        backdiag.ShowDialog()
+        txtnote.BackColor = backdiag.Color
+        barraapp.BackColor = txtnote.BackColor
+    End Sub
+
+    Private Sub ChangeColorOfTextToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChangeColorOfTextToolStripMenuItem.Click
+        colortextdiag.ShowDialog()
+        txtnote.ForeColor = colortextdiag.Color
+        barraapp.ForeColor = txtnote.ForeColor
+        fontdialog.Color = barraapp.ForeColor
+    End Sub
+
+    Private Sub maxbott_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles maxbott.Click
+        Me.WindowState = FormWindowState.Maximized
+        maxbott.Enabled = False
+        normbott.Enabled = True
+    End Sub
+
+    Private Sub normbott_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles normbott.Click
+        Me.WindowState = FormWindowState.Normal
+        normbott.Enabled = False 'prendiamo ben nota di disattivare il pulsante che ci porta in quella modalità
+        maxbott.Enabled = True 'ora attiviamo il pulsante che ci porta in modalita' ingrandita
+
+    End Sub
+
+    Private Sub ToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton.Click
+        avvio_ita.Show()
+        Me.Close()
+    End Sub
+
+    Private Sub testo_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles testo.PrintPage
+        e.Graphics.DrawString(Me.Text, txtnote.Font, Brushes.Red, 50, 50)
+        e.Graphics.DrawString(txtnote.Text, txtnote.Font, Brushes.Black, 100, 100)
+    End Sub
+End Class
