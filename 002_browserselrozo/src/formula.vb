@@ -15,7 +15,7 @@ Public Class formula
     End Sub
 
     Private Sub ritorno_Click(sender As Object, e As EventArgs) Handles ritorno.Click
-        sellang.Show()
+        Lingua.Show()
         Me.Close()
     End Sub
 End Class

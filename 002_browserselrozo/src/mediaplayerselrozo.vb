@@ -19,7 +19,7 @@ Public Class mediaplayerselrozo
     End Sub
 
     Private Sub CloseBott_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseBott.Click
-        sellang.Show()
+        Lingua.Show()
         Me.Close()
     End Sub
 

@@ -15,7 +15,7 @@ Public Class qrcode
     End Sub
 
     Private Sub closebott_Click(sender As System.Object, e As System.EventArgs) Handles closebott.Click
-        sellang.Show()
+        Lingua.Show()
         Me.Close()
     End Sub
 End Class

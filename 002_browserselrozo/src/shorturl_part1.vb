@@ -2,7 +2,7 @@ Public Class shorturl_part1
     Dim longurl As String
 
     Private Sub close_Click(sender As Object, e As EventArgs) Handles closebott.Click
-        sellang.Show()
+        Lingua.Show()
         Me.Close()
     End Sub
 

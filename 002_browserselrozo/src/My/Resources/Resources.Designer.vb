@@ -80,6 +80,13 @@ Namespace My.Resources
             End Get
         End Property
 
+        Friend ReadOnly Property cancbott() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("cancbott", resourceCulture)
+                Return CType(obj, System.Drawing.Bitmap)
+            End Get
+        End Property
+
         Friend ReadOnly Property Cancella() As System.Drawing.Bitmap
             Get
                 Dim obj As Object = ResourceManager.GetObject("Cancella", resourceCulture)
@@ -122,6 +129,13 @@ Namespace My.Resources
             End Get
         End Property
 
+        Friend ReadOnly Property InizialePiccola() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("InizialePiccola", resourceCulture)
+                Return CType(obj, System.Drawing.Bitmap)
+            End Get
+        End Property
+
         Friend ReadOnly Property LANDisponibile() As System.Drawing.Bitmap
             Get
                 Dim obj As Object = ResourceManager.GetObject("LANDisponibile", resourceCulture)
@@ -132,6 +146,13 @@ Namespace My.Resources
         Friend ReadOnly Property LANNonDisponibile() As System.Drawing.Bitmap
             Get
                 Dim obj As Object = ResourceManager.GetObject("LANNonDisponibile", resourceCulture)
+                Return CType(obj, System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property logogoodev() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("logogoodev", resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
