@@ -21,7 +21,7 @@ Public Class Messaggio
     Private Sub downbott_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles downbott.Click
         download = New WebClient
         ' The file is saved to the path typed in the savetext box of percorso_en.
-        download.DownloadFileAsync(New Uri("https://downloads.example/Browser%20Selrozo/File%20x%20Setup/setup_1032.exe"), percorso_en.savetext.Text)
+        download.DownloadFileAsync(New Uri(My.Settings.DownloadAddress), percorso_en.savetext.Text)
     End Sub
 
     Private Sub download_DownloadFileCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs) Handles download.DownloadFileCompleted

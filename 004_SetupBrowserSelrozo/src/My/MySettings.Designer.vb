@@ -38,5 +38,30 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://downloads.example/Browser%20Selrozo/File%20x%20Setup/setup_1032.exe")>  _
+        Public ReadOnly Property DownloadAddress() As String
+            Get
+                Return CType(Me("DownloadAddress"),String)
+            End Get
+        End Property
     End Class
+End Namespace
+
+Namespace My
+    
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute()>  _
+    Friend Module MySettingsProperty
+        
+        <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")>  _
+        Friend ReadOnly Property Settings() As Global.SetupBrowserSelrozo.My.MySettings
+            Get
+                Return Global.SetupBrowserSelrozo.My.MySettings.Default
+            End Get
+        End Property
+    End Module
 End Namespace
