@@ -27,6 +27,11 @@ Public MustInherit Class FormsTest
         SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
     End Sub
 
+    ''' <summary>The form's control or component of that name, as its designer declares it.</summary>
+    Protected Shared Function Member(form As Form, name As String) As Object
+        Return form.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(form)
+    End Function
+
     ''' <summary>Raises target's own On(eventName) method, as the user's action does.</summary>
     Protected Shared Sub Raise(target As Object, eventName As String, Optional args As EventArgs = Nothing)
         If args Is Nothing Then args = EventArgs.Empty
@@ -39,12 +44,12 @@ Public MustInherit Class FormsTest
     ''' answers are closed. Returns each dialog's caption and message, as "caption|message".
     ''' </summary>
     Protected Shared Function Answer(action As Action, ParamArray answers As Action(Of Form)()) As List(Of String)
-        Dim seen As New List(Of Form)(Application.OpenForms.Cast(Of Form))
+        Dim seen As New List(Of Form)(Application.OpenForms.Cast(Of Form).Where(Function(f) f.Visible))
         Dim said As New List(Of String)
         Dim timer As New Windows.Forms.Timer With {.Interval = 100}
         AddHandler timer.Tick,
             Sub()
-                Dim dialog = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso Not seen.Contains(f))
+                Dim dialog = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso Not seen.Contains(f))
                 If dialog Is Nothing Then Exit Sub
                 seen.Add(dialog)
                 Dim message = dialog.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
@@ -60,9 +65,9 @@ Public MustInherit Class FormsTest
         Return said
     End Function
 
-    ''' <summary>Types text into the dialog's first text or combo box and presses its accept button.</summary>
+    ''' <summary>Types text into the dialog's first box that takes typing and presses its accept button.</summary>
     Protected Shared Sub Type(dialog As Form, text As String)
-        dialog.Controls.Cast(Of Control).First(Function(c) TypeOf c Is TextBox OrElse TypeOf c Is ComboBox).Text = text
+        dialog.Controls.Cast(Of Control).First(Function(c) TypeOf c Is TextBox OrElse (TypeOf c Is ComboBox AndAlso CType(c, ComboBox).DropDownStyle = ComboBoxStyle.DropDown)).Text = text
         CType(dialog.AcceptButton, Button).PerformClick()
     End Sub
 
