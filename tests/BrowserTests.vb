@@ -3,14 +3,13 @@ Public Class BrowserTests
 
     <Fact>
     Public Sub AddressBarShowsOnRequestAndHidesAfterGoEnterOrLeaving()
-        For Each browser As Object In {App.Browser_eng, App.Browser_ita}
-            Dim form As Form = browser
-            Dim bar As StatusStrip = form.Controls("barra"), box = form.Controls("txturl"), go = form.Controls("urlgo")
-            form.Show()
+        For Each browser As Form In {App.Browser_eng, App.Browser_ita}
+            Dim bar = Member(browser, "barra"), box = Member(browser, "txturl"), go = Member(browser, "urlgo")
+            browser.Show()
             For Each hide As Action In {Sub() Raise(go, "Click"),
                                         Sub() Raise(box, "KeyDown", New KeyEventArgs(Keys.Enter)),
                                         Sub() Raise(bar, "MouseLeave")}
-                Raise(form.Controls("accessobarra"), "Click")
+                Raise(Member(browser, "accessobarra"), "Click")
                 Assert.True(bar.Visible AndAlso box.Visible AndAlso go.Visible)
                 box.Text = "http://127.0.0.1/"
                 hide()
@@ -22,10 +21,9 @@ Public Class BrowserTests
     <Fact>
     Public Sub ProgressBarShowsThePercentWithinItsRange()
         For Each browser As Form In {App.Browser_eng, App.Browser_ita}
-            Dim bar = CType(CType(browser.Controls("barra"), StatusStrip).Items("caricamentobar"), ToolStripProgressBar)
             Dim progress = Function(current As Long, maximum As Long)
-                               Raise(browser.Controls("int_browser"), "ProgressChanged", New WebBrowserProgressChangedEventArgs(current, maximum))
-                               Return bar.Value
+                               Raise(Member(browser, "int_browser"), "ProgressChanged", New WebBrowserProgressChangedEventArgs(current, maximum))
+                               Return Member(browser, "caricamentobar").Value
                            End Function
             Assert.Equal(25, progress(30, 120))
             Assert.Equal(0, progress(-1, 120))
@@ -47,14 +45,13 @@ Public Class BrowserTests
     <Fact>
     Public Sub ShortenerRunsTheCheckedServiceAndOtherTurnsItOff()
         For Each shortener As Form In {App.shorturl_eng, App.shorturl_ita}
-            Dim page = shortener.Controls("tabpage").Controls("createpag")
-            Dim services = page.Controls("GroupBox1")
+            Dim box = Member(shortener, "txtlongurl"), shorten = Member(shortener, "loadshort")
             shortener.Show()
-            page.Controls("txtlongurl").Text = "http://127.0.0.1/a?b=1&c=2"
-            CType(services.Controls("isgd"), RadioButton).Checked = True
-            Assert.Empty(Answer(Sub() Raise(page.Controls("loadshort"), "Click")))
-            Assert.StartsWith("URL Shortener Bug|", Assert.Single(Answer(Sub() CType(services.Controls("other"), RadioButton).Checked = True)))
-            Assert.False(page.Controls("txtlongurl").Enabled OrElse page.Controls("loadshort").Enabled)
+            box.Text = "http://127.0.0.1/a?b=1&c=2"
+            Member(shortener, "isgd").Checked = True
+            Assert.Empty(Answer(Sub() Raise(shorten, "Click")))
+            Assert.StartsWith("URL Shortener Bug|", Assert.Single(Answer(Sub() Member(shortener, "other").Checked = True)))
+            Assert.False(box.Enabled OrElse shorten.Enabled)
         Next
         AssertOpens(App.shorturl_eng, App.shorturl_eng.closebott, Function() App.Browser_eng)
         AssertOpens(App.shorturl_ita, App.shorturl_ita.closebott, Function() App.Browser_ita)
