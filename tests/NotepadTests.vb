@@ -22,6 +22,10 @@ Public Class NotepadTests
             text.Text = "changed"
             Answer(Sub() Raise(Member(notepad, "SaveAsTextToolStripMenuItem"), "Click"), Sub(d) Type(d, saved))
             Assert.Equal("changed", File.ReadAllText(saved))
+            ' A file can't be saved inside a file: the notepad says so and keeps the text.
+            Dim said = Answer(Sub() Raise(Member(notepad, "SaveAsTextToolStripMenuItem"), "Click"), Sub(d) Type(d, Path.Combine(source, "note.txt")))
+            Assert.Contains(If(notepad.Name = "Notepad_eng", "|Error: ", "|Errore: "), said.Last())
+            Assert.Equal("changed", text.Text)
             Raise(Member(notepad, "closebott"), "Click")
             Assert.Equal("", text.Text)
             Assert.Equal("", title.Text)
@@ -40,6 +44,13 @@ Public Class NotepadTests
             Answer(Sub() Raise(Member(notepad, "OpenEncryptedFileToolStripMenuItem"), "Click"), Sub(d) Type(d, secret), Sub(d) Type(d, "7"))
             Assert.Equal("Ab", text.Text)
             Assert.Equal(secret & " [ENC]", Member(notepad, "lbltitolo").Text)
+            ' Past 32767 characters, and characters outside the ANSI code page, come back the same.
+            Dim longer = "Жé€" & New String("x"c, 32767)
+            text.Text = longer
+            Assert.Equal(2, Answer(Sub() Raise(Member(notepad, "SaveAsEncryptedTextToolStripMenuItem"), "Click"), Sub(d) Type(d, secret & "2"), Sub(d) Type(d, "7")).Count)
+            Raise(Member(notepad, "closebott"), "Click")
+            Answer(Sub() Raise(Member(notepad, "OpenEncryptedFileToolStripMenuItem"), "Click"), Sub(d) Type(d, secret & "2"), Sub(d) Type(d, "7"))
+            Assert.Equal(longer, text.Text)
         Next
     End Sub
 
@@ -75,6 +86,12 @@ Public Class NotepadTests
             ' The title is red at 50, 50; the text black at 100, 100.
             Assert.True(Drawn(page, 50, Function(c) c.R > 200 AndAlso c.G < 80 AndAlso c.B < 80))
             Assert.True(Drawn(page, 100, Function(c) c.R < 60 AndAlso c.G < 60 AndAlso c.B < 60))
+            ' Text longer than a page goes on to the next pages, which start at 100 too.
+            Member(notepad, "txtnote").Text = String.Join(vbCrLf, Enumerable.Range(1, 150))
+            document.Print()
+            Dim pages = preview.GetPreviewPageInfo()
+            Assert.True(pages.Length > 1)
+            Assert.True(Drawn(pages.Last().Image, 100, Function(c) c.R < 60 AndAlso c.G < 60 AndAlso c.B < 60))
         Next
     End Sub
 

@@ -45,11 +45,11 @@ Public Class Notepad
                 contents = contents.Trim
                 Dim myArr() As String
                 myArr = contents.Split(" "c)
-                Dim x As Short
-                Dim ascii As Short
+                Dim x As Integer
+                Dim ascii As Integer
                 For x = 0 To myArr.Length - 1
-                    ascii = CShort(myArr(x))
-                    asciiEnc = Chr(ascii Xor passw)
+                    ascii = CInt(myArr(x))
+                    asciiEnc = ChrW(ascii Xor passw)
                     decoded = decoded & asciiEnc
                 Next
                 txtnote.Text = decoded
@@ -72,14 +72,14 @@ Public Class Notepad
                 password = InputBox("Enter Encryption Code")
                 If password = "" Then Exit Sub
                 Dim passw As Short = CType(password, Short)
-                Dim torun As Short
-                torun = CShort(txtnote.Text.Length)
+                Dim torun As Integer
+                torun = txtnote.Text.Length
                 stream = My.Computer.FileSystem.OpenTextFileWriter(savefile.FileName, False)
-                Dim i As Short
+                Dim i As Integer
                 Dim letter As Char
                 For i = 0 To torun - 1
                     letter = CType(txtnote.Text.Substring(i, 1), Char)
-                    stream.Write(Asc(letter) Xor passw)
+                    stream.Write(AscW(letter) Xor passw)
                     stream.Write(" ")
                 Next
                 closebott.Enabled = True
@@ -99,7 +99,11 @@ Public Class Notepad
 
     Private Sub SaveAsTextToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveAsTextToolStripMenuItem.Click
         If savefile.ShowDialog = Windows.Forms.DialogResult.OK Then
-            My.Computer.FileSystem.WriteAllText(savefile.FileName, txtnote.Text, False)
+            Try
+                My.Computer.FileSystem.WriteAllText(savefile.FileName, txtnote.Text, False)
+            Catch ex As Exception
+                MsgBox("An error occurred." & vbCrLf & ex.Message, MsgBoxStyle.Exclamation, "Notepad Error")
+            End Try
         End If
     End Sub
 
@@ -116,19 +120,19 @@ Public Class Notepad
     End Sub
 
     Private Sub ChangeFontToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChangeFontToolStripMenuItem.Click
-        fontdialog.ShowDialog()
+        If fontdialog.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
         txtnote.Font = fontdialog.Font
         barraapp.Font = txtnote.Font
     End Sub
 
     Private Sub ChangeBackColorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChangeBackColorToolStripMenuItem.Click
-        backdiag.ShowDialog()
+        If backdiag.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
         txtnote.BackColor = backdiag.Color
         barraapp.BackColor = txtnote.BackColor
     End Sub
 
     Private Sub ChangeColorOfTextToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChangeColorOfTextToolStripMenuItem.Click
-        colortextdiag.ShowDialog()
+        If colortextdiag.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
         txtnote.ForeColor = colortextdiag.Color
         barraapp.ForeColor = txtnote.ForeColor
         fontdialog.Color = barraapp.ForeColor

@@ -42,9 +42,9 @@ Public Class Notepad_eng
                 testodec = My.Computer.FileSystem.ReadAllText(openfile.FileName)
                 testodec = testodec.Trim
                 testoarray = testodec.Split(" ")
-                For i As Short = 0 To testoarray.Length - 1
-                    Dim numero As Short = testoarray(i)
-                    Dim carattere As Char = Chr(numero Xor chaveprotezione)
+                For i As Integer = 0 To testoarray.Length - 1
+                    Dim numero As Integer = testoarray(i)
+                    Dim carattere As Char = ChrW(numero Xor chaveprotezione)
                     buffer += carattere
                 Next
                 txtnote.Text = buffer
@@ -64,7 +64,7 @@ Public Class Notepad_eng
         Dim scrivi As StreamWriter = Nothing
         Dim chaveprotezione As Short
         Dim carattere As Char
-        Dim lunghezza As Short
+        Dim lunghezza As Integer
         If savefile.ShowDialog() = DialogResult.OK Then
             Try
                 Dim password As String = InputBox("Insert protection code", "")
@@ -74,9 +74,9 @@ Public Class Notepad_eng
                 chaveprotezione = password
                 lunghezza = txtnote.Text.Length
                 scrivi = My.Computer.FileSystem.OpenTextFileWriter(savefile.FileName, False)
-                For i As Short = 0 To lunghezza - 1
+                For i As Integer = 0 To lunghezza - 1
                     carattere = txtnote.Text.Substring(i, 1)
-                    scrivi.Write((Asc(carattere) Xor chaveprotezione))
+                    scrivi.Write((AscW(carattere) Xor chaveprotezione))
                     scrivi.Write(" ")
                 Next
                 closebott.Enabled = True
@@ -97,7 +97,11 @@ Public Class Notepad_eng
 
     Private Sub SaveAsTextToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveAsTextToolStripMenuItem.Click
         If savefile.ShowDialog() = DialogResult.OK Then
-            My.Computer.FileSystem.WriteAllText(savefile.FileName, txtnote.Text, False)
+            Try
+                My.Computer.FileSystem.WriteAllText(savefile.FileName, txtnote.Text, False)
+            Catch excp As Exception
+                MsgBox("Error: " + vbNewLine + excp.Message, MsgBoxStyle.Exclamation)
+            End Try
         End If
     End Sub
 
@@ -114,19 +118,19 @@ Public Class Notepad_eng
     End Sub
 
     Private Sub ChangeFontToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChangeFontToolStripMenuItem.Click
-        fontdialog.ShowDialog()
+        If fontdialog.ShowDialog() <> DialogResult.OK Then Exit Sub
         txtnote.Font = fontdialog.Font
         barraapp.Font = txtnote.Font
     End Sub
 
     Private Sub ChangeBackColorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChangeBackColorToolStripMenuItem.Click
-        backdiag.ShowDialog()
+        If backdiag.ShowDialog() <> DialogResult.OK Then Exit Sub
         txtnote.BackColor = backdiag.Color
         barraapp.BackColor = txtnote.BackColor
     End Sub
 
     Private Sub ChangeColorOfTextToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChangeColorOfTextToolStripMenuItem.Click
-        colortextdiag.ShowDialog()
+        If colortextdiag.ShowDialog() <> DialogResult.OK Then Exit Sub
         txtnote.ForeColor = colortextdiag.Color
         barraapp.ForeColor = txtnote.ForeColor
         fontdialog.Color = barraapp.ForeColor
@@ -149,8 +153,17 @@ Public Class Notepad_eng
         Me.Close()
     End Sub
 
+    Private stampato As Integer
+
     Private Sub testo_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles testo.PrintPage
+        Dim pagina As New RectangleF(100, 100, e.MarginBounds.Right - 100, e.MarginBounds.Bottom - 100)
+        Dim caratteri, righe As Integer
         e.Graphics.DrawString(Me.Text, txtnote.Font, Brushes.Red, 50, 50)
-        e.Graphics.DrawString(txtnote.Text, txtnote.Font, Brushes.Black, 100, 100)
+        e.Graphics.MeasureString(txtnote.Text.Substring(stampato), txtnote.Font, pagina.Size, StringFormat.GenericDefault, caratteri, righe)
+        e.Graphics.DrawString(txtnote.Text.Substring(stampato, caratteri), txtnote.Font, Brushes.Black, pagina)
+        ' What doesn't fit on this page is printed on the next.
+        stampato += caratteri
+        e.HasMorePages = stampato < txtnote.Text.Length
+        If Not e.HasMorePages Then stampato = 0
     End Sub
 End Class

@@ -43,11 +43,11 @@ Public Class Notepad_ita
                 doccripplet = My.Computer.FileSystem.ReadAllText(openfile.FileName)
                 doccripplet = doccripplet.Trim()
                 Dim arra() As String = doccripplet.Split(" ")
-                Dim c, t As Short
+                Dim c, t As Integer
                 Dim cripplet As Char
                 For c = 0 To arra.Length - 1
                     t = arra(c)
-                    cripplet = Chr(t Xor codshort)
+                    cripplet = ChrW(t Xor codshort)
                     testoTemporaneo = testoTemporaneo & cripplet
                 Next
                 txtnote.Text = testoTemporaneo
@@ -73,13 +73,13 @@ Public Class Notepad_ita
                 If cod = "" Then Exit Sub
                 Dim codshort As Short
                 codshort = cod
-                Dim n, i As Short
+                Dim n, i As Integer
                 n = txtnote.Text.Length
                 infile = My.Computer.FileSystem.OpenTextFileWriter(savefile.FileName, False)
                 Dim gech As Char
                 For i = 0 To n - 1
                     gech = txtnote.Text.Substring(i, 1)
-                    infile.Write(Asc(gech) Xor codshort)
+                    infile.Write(AscW(gech) Xor codshort)
                     infile.Write(" ")
                 Next
                 closebott.Enabled = True
@@ -99,7 +99,11 @@ Public Class Notepad_ita
 
     Private Sub SaveAsTextToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveAsTextToolStripMenuItem.Click
         If savefile.ShowDialog = Windows.Forms.DialogResult.OK Then
-            My.Computer.FileSystem.WriteAllText(savefile.FileName, txtnote.Text, False)
+            Try
+                My.Computer.FileSystem.WriteAllText(savefile.FileName, txtnote.Text, False)
+            Catch exx As Exception
+                MsgBox("Errore: " & vbNewLine & exx.Message, MsgBoxStyle.Exclamation)
+            End Try
         End If
     End Sub
 
@@ -118,20 +122,20 @@ Public Class Notepad_ita
     End Sub
 
     Private Sub ChangeFontToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChangeFontToolStripMenuItem.Click
-        fontdialog.ShowDialog()
+        If fontdialog.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
         txtnote.Font = fontdialog.Font
         barraapp.Font = txtnote.Font
 
     End Sub
 
     Private Sub ChangeBackColorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChangeBackColorToolStripMenuItem.Click
-        backdiag.ShowDialog()
+        If backdiag.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
         txtnote.BackColor = backdiag.Color
         barraapp.BackColor = txtnote.BackColor
     End Sub
 
     Private Sub ChangeColorOfTextToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChangeColorOfTextToolStripMenuItem.Click
-        colortextdiag.ShowDialog()
+        If colortextdiag.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
         txtnote.ForeColor = colortextdiag.Color
         barraapp.ForeColor = txtnote.ForeColor
         fontdialog.Color = barraapp.ForeColor
@@ -155,8 +159,17 @@ Public Class Notepad_ita
         Me.Close()
     End Sub
 
+    Private stampato As Integer
+
     Private Sub testo_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles testo.PrintPage
+        Dim pagina As New RectangleF(100, 100, e.MarginBounds.Right - 100, e.MarginBounds.Bottom - 100)
+        Dim caratteri, righe As Integer
         e.Graphics.DrawString(Me.Text, txtnote.Font, Brushes.Red, 50, 50)
-        e.Graphics.DrawString(txtnote.Text, txtnote.Font, Brushes.Black, 100, 100)
+        e.Graphics.MeasureString(txtnote.Text.Substring(stampato), txtnote.Font, pagina.Size, StringFormat.GenericDefault, caratteri, righe)
+        e.Graphics.DrawString(txtnote.Text.Substring(stampato, caratteri), txtnote.Font, Brushes.Black, pagina)
+        ' Quello che non sta in questa pagina va nella successiva.
+        stampato += caratteri
+        e.HasMorePages = stampato < txtnote.Text.Length
+        If Not e.HasMorePages Then stampato = 0
     End Sub
 End Class
