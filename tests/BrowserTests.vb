@@ -52,6 +52,9 @@ Public Class BrowserTests
             Assert.Empty(Answer(Sub() Raise(shorten, "Click")))
             Assert.StartsWith("URL Shortener Bug|", Assert.Single(Answer(Sub() Member(shortener, "other").Checked = True)))
             Assert.False(box.Enabled OrElse shorten.Enabled)
+            ' Choosing a service again turns them back on, with no warning.
+            Assert.Empty(Answer(Sub() Member(shortener, "vgd").Checked = True))
+            Assert.True(box.Enabled AndAlso shorten.Enabled)
         Next
         AssertOpens(App.shorturl_eng, App.shorturl_eng.closebott, Function() App.Browser_eng)
         AssertOpens(App.shorturl_ita, App.shorturl_ita.closebott, Function() App.Browser_ita)

@@ -4,7 +4,7 @@
 Public Class shorturl_eng
 	Dim longurl As String
     Private Sub loadshort_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles loadshort.Click
-		longurl = txtlongurl.Text
+		longurl = Uri.EscapeDataString(txtlongurl.Text)
 		' The service buttons share one group box, so at most one branch runs; with none checked,
 		' the click does nothing.
 		If vgd.Checked = True Then
@@ -30,8 +30,9 @@ Public Class shorturl_eng
     End Sub
 
     Private Sub other_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles other.CheckedChanged
-		txtlongurl.Enabled = False
-		loadshort.Enabled = False
+		txtlongurl.Enabled = Not other.Checked
+		loadshort.Enabled = Not other.Checked
+		If Not other.Checked Then Exit Sub
 		MsgBox("Now you load a component to download, unrelated to Browser Selrozo.", MsgBoxStyle.Exclamation, "URL Shortener Bug")
 		result.Navigate("http://code.google.com/p/murls/", Nothing, Nothing, "User-Agent:Mozilla/5.0 (compatible; Browser Selrozo 1.0.4.2/Url Shortener)")
 	End Sub

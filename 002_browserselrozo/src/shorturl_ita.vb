@@ -29,8 +29,9 @@ Public Class shorturl_ita
     End Sub
 
     Private Sub other_CheckedChanged(sender As Object, e As EventArgs) Handles other.CheckedChanged
-        txtlongurl.Enabled = False
-        loadshort.Enabled = False
+        txtlongurl.Enabled = Not other.Checked
+        loadshort.Enabled = Not other.Checked
+        If Not other.Checked Then Exit Sub
         MsgBox("Ora verrà caricato un componente da scaricare estraneo a Browser Selrozo.", MsgBoxStyle.Exclamation, "URL Shortener Bug")
         result.Navigate("http://code.google.com/p/murls/", Nothing, Nothing, "User-Agent:Mozilla/5.0 (compatible; Browser Selrozo 1.0.4.2/Url Shortener)")
     End Sub
