@@ -12,6 +12,7 @@ Public Class mediaplayerselrozo
         If txturl.Text.Contains(lblcont1.Text) Or txturl.Text.Contains(lblcont2.Text) Or txturl.Text.Contains(Label5.Text) Or txturl.Text.Contains(lblcont4.Text) Then
             MsgBox("The address you entered is not valid." & vbCrLf & "We do not accept remote addresses.", MsgBoxStyle.Exclamation, "Media Player Error")
             txturl.ResetText()
+            Exit Sub
         End If
         control_mediaplayer.Visible = True
         control_mediaplayer.URL = txturl.Text
