@@ -1,4 +1,5 @@
 Imports System.Reflection
+Imports System.Security.Cryptography.X509Certificates
 Imports System.Threading
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
@@ -95,34 +96,64 @@ Public MustInherit Class FormsTest
     End Sub
 End Class
 
-''' <summary>An HTTP server on 127.0.0.1 that answers every request with the same body.</summary>
+''' <summary>
+''' An HTTP server on 127.0.0.1 that answers every request with the same body. Given a certificate,
+''' it is an HTTPS proxy instead: it answers CONNECT, then the request that comes over TLS.
+''' </summary>
 Public Class LocalServer
     Implements IDisposable
 
     Private ReadOnly listener As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
     Public ReadOnly Address As String
 
-    Public Sub New(body As Byte())
+    Public Sub New(body As Byte(), Optional certificate As X509Certificate2 = Nothing)
         listener.Start()
         Address = "http://127.0.0.1:" & CType(listener.LocalEndpoint, Net.IPEndPoint).Port & "/"
-        Call New Thread(Sub() Serve(body)) With {.IsBackground = True}.Start()
+        Call New Thread(Sub() Serve(body, certificate)) With {.IsBackground = True}.Start()
     End Sub
 
-    Private Sub Serve(body As Byte())
+    ''' <summary>A new self-signed certificate with its key, made by openssl.</summary>
+    Public Shared Function SelfSigned() As X509Certificate2
+        Dim folder = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())).FullName
+        For Each arguments In {"req -x509 -newkey rsa:2048 -nodes -subj /CN=localhost -days 1 -keyout key.pem -out cert.pem",
+                               "pkcs12 -export -inkey key.pem -in cert.pem -out cert.pfx -passout pass: -keypbe PBE-SHA1-3DES -certpbe PBE-SHA1-3DES -macalg sha1"}
+            Process.Start(New ProcessStartInfo("openssl", arguments) With {.WorkingDirectory = folder, .UseShellExecute = False}).WaitForExit()
+        Next
+        Return New X509Certificate2(IO.Path.Combine(folder, "cert.pfx"), "")
+    End Function
+
+    Private Sub Serve(body As Byte(), certificate As X509Certificate2)
         Try
             Do
-                Using client = listener.AcceptTcpClient(), stream = client.GetStream()
-                    Dim reader As New IO.StreamReader(stream)
-                    While reader.ReadLine() <> ""
-                    End While
-                    Dim head = Text.Encoding.ASCII.GetBytes("HTTP/1.1 200 OK" & vbCrLf & "Content-Length: " & body.Length & vbCrLf & "Connection: close" & vbCrLf & vbCrLf)
-                    stream.Write(head, 0, head.Length)
-                    stream.Write(body, 0, body.Length)
+                Using client = listener.AcceptTcpClient()
+                    Dim stream As IO.Stream = client.GetStream()
+                    ReadHead(stream)
+                    If certificate IsNot Nothing Then
+                        Send(stream, "HTTP/1.1 200 Connection established" & vbCrLf & "Content-Length: 0" & vbCrLf & vbCrLf, {})
+                        Dim tls As New Net.Security.SslStream(stream)
+                        tls.AuthenticateAsServer(certificate)
+                        stream = tls
+                        ReadHead(stream)
+                    End If
+                    Send(stream, "HTTP/1.1 200 OK" & vbCrLf & "Content-Length: " & body.Length & vbCrLf & "Connection: close" & vbCrLf & vbCrLf, body)
+                    stream.Dispose()
                 End Using
             Loop
         Catch ex As Exception
             ' The listener was stopped.
         End Try
+    End Sub
+
+    Private Shared Sub ReadHead(stream As IO.Stream)
+        Dim reader As New IO.StreamReader(stream)
+        While reader.ReadLine() <> ""
+        End While
+    End Sub
+
+    Private Shared Sub Send(stream As IO.Stream, head As String, body As Byte())
+        Dim bytes = Text.Encoding.ASCII.GetBytes(head)
+        stream.Write(bytes, 0, bytes.Length)
+        stream.Write(body, 0, body.Length)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

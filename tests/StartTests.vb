@@ -15,11 +15,14 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub UpdateCheckTellsOnlyOfANewerVersion()
+    Public Sub UpdateCheckTellsOnlyOfANewerVersionReadOverHttps()
         Dim proxy = WebRequest.DefaultWebProxy
+        ' The proxy answers only over TLS, so the check hears of a version only through HTTPS.
+        Dim certificate = LocalServer.SelfSigned()
+        ServicePointManager.ServerCertificateValidationCallback = Function(sender, presented, chain, errors) presented.GetCertHashString() = certificate.GetCertHashString()
         Try
             For Each newest In {"99.0.0.0", "1.0.4.2"}
-                Using server As New LocalServer(Text.Encoding.ASCII.GetBytes(newest & vbCrLf))
+                Using server As New LocalServer(Text.Encoding.ASCII.GetBytes(newest & vbCrLf), certificate)
                     WebRequest.DefaultWebProxy = New WebProxy(server.Address)
                     Dim said = Answer(Sub() App.Lingua.Show())
                     If newest = "1.0.4.2" Then Assert.Empty(said) Else Assert.Contains("99.0.0.0", Assert.Single(said))
@@ -28,6 +31,7 @@ Public Class StartTests
             Next
         Finally
             WebRequest.DefaultWebProxy = proxy
+            ServicePointManager.ServerCertificateValidationCallback = Nothing
         End Try
     End Sub
 

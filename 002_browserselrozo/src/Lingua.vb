@@ -3,7 +3,7 @@ Imports SawqUpdate
 Public Class Lingua
 
     Private Sub Update_ita_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Sawq.InformationFile = "http://updates.example/browser/update.txt"
+        Sawq.InformationFile = "https://updates.example/browser/update.txt"
         Sawq.CurrentVersion = Application.ProductVersion
         Sawq.CheckUpdate()
     End Sub
