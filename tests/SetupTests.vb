@@ -55,4 +55,27 @@ Public Class SetupTests
             Assert.Equal(target, Setup.finish_en.savetext.Text)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub FailedDownloadSaysSoAndCanBeTriedAgain()
+        Dim closed As New LocalServer({})
+        closed.Dispose()
+        SetupBrowserSelrozo.My.MySettings.Default("DownloadAddress") = closed.Address & "setup_1032.exe"
+        Setup.percorso_en.savetext.Text = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Dim message = Setup.Messaggio
+        message.Show()
+        Raise(message.timer, "Tick")
+        Dim warned As Boolean
+        Dim said = Answer(Sub()
+                              Raise(message.downbott, "Click")
+                              WaitFor(Function() warned OrElse message.IsDisposed)
+                          End Sub, Sub(d)
+                                       warned = True
+                                       d.Close()
+                                   End Sub)
+        Assert.Contains("|Error: ", Assert.Single(said))
+        Assert.False(message.IsDisposed)
+        Assert.False(Setup.finish_en.Visible)
+        Assert.True(message.downbott.Enabled)
+    End Sub
 End Class

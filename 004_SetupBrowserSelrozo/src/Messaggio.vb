@@ -19,12 +19,18 @@ Public Class Messaggio
     End Sub
 
     Private Sub downbott_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles downbott.Click
+        downbott.Enabled = False
         download = New WebClient
         ' The file is saved to the path typed in the savetext box of percorso_en.
         download.DownloadFileAsync(New Uri(My.Settings.DownloadAddress), percorso_en.savetext.Text)
     End Sub
 
     Private Sub download_DownloadFileCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs) Handles download.DownloadFileCompleted
+        If e.Error IsNot Nothing Then
+            MsgBox("Error: " & vbNewLine & e.Error.Message, MsgBoxStyle.Exclamation)
+            downbott.Enabled = True
+            Exit Sub
+        End If
         Me.Close()
         finish_en.Show()
         ProgressBar1.Value = 0
