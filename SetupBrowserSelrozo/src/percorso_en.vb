@@ -7,13 +7,13 @@ Public Class percorso_en
 
     Private Sub freedisksist_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles freedisksist.LinkClicked
 
-        Dim driii As System.IO.DriveInfo
-        For Each driii In driveInfo
+        Dim drive As System.IO.DriveInfo
+        For Each drive In driveInfo
             ' A drive that is not ready throws on TotalSize; the empty Catch skips it and the loop
             ' shows the next.
             Try
 
-                MsgBox("Drive: " & driii.Name.ToString() & Environment.NewLine & "Size: " & driii.TotalSize.ToString() & Environment.NewLine & "Free Space: " & driii.TotalFreeSpace.ToString() & Environment.NewLine & Environment.NewLine, vbInformation, "Space on Disks")
+                MsgBox("Drive: " & drive.Name & Environment.NewLine & "Size: " & drive.TotalSize.ToString() & Environment.NewLine & "Free Space: " & drive.TotalFreeSpace.ToString() & Environment.NewLine & Environment.NewLine, vbInformation, "Space on Disks")
 
             Catch ex As Exception
 

@@ -101,7 +101,7 @@ Partial Class Lingua
         Me.Font = New System.Drawing.Font("Calibri", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Margin = New System.Windows.Forms.Padding(4)
-        Me.Name = "Update_ita"
+        Me.Name = "Lingua"
         Me.Text = "Update Service of Browser Selrozo"
         CType(Me.Italiano, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.English, System.ComponentModel.ISupportInitialize).EndInit()

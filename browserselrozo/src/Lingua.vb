@@ -2,7 +2,7 @@ Imports SawqUpdate
 
 Public Class Lingua
 
-    Private Sub Update_ita_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Lingua_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Sawq.InformationFile = "https://updates.example/browser/update.txt"
         Sawq.CurrentVersion = Application.ProductVersion
         Sawq.CheckUpdate()

@@ -39,16 +39,16 @@ Public Class Notepad_ita
                 If cod = "" Then Exit Sub
                 Dim codshort As Short
                 codshort = cod
-                Dim doccripplet As String
-                doccripplet = My.Computer.FileSystem.ReadAllText(openfile.FileName)
-                doccripplet = doccripplet.Trim()
-                Dim arra() As String = doccripplet.Split(" ")
+                Dim testodec As String
+                testodec = My.Computer.FileSystem.ReadAllText(openfile.FileName)
+                testodec = testodec.Trim()
+                Dim arra() As String = testodec.Split(" ")
                 Dim c, t As Integer
-                Dim cripplet As Char
+                Dim carattere As Char
                 For c = 0 To arra.Length - 1
                     t = arra(c)
-                    cripplet = ChrW(t Xor codshort)
-                    testoTemporaneo = testoTemporaneo & cripplet
+                    carattere = ChrW(t Xor codshort)
+                    testoTemporaneo = testoTemporaneo & carattere
                 Next
                 txtnote.Text = testoTemporaneo
                 Me.Text = "Notepad Selrozo - " & openfile.FileName & " [ENC]"
@@ -76,10 +76,10 @@ Public Class Notepad_ita
                 Dim n, i As Integer
                 n = txtnote.Text.Length
                 infile = My.Computer.FileSystem.OpenTextFileWriter(savefile.FileName, False)
-                Dim gech As Char
+                Dim carattere As Char
                 For i = 0 To n - 1
-                    gech = txtnote.Text.Substring(i, 1)
-                    infile.Write(AscW(gech) Xor codshort)
+                    carattere = txtnote.Text.Substring(i, 1)
+                    infile.Write(AscW(carattere) Xor codshort)
                     infile.Write(" ")
                 Next
                 closebott.Enabled = True

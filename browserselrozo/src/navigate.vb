@@ -19,11 +19,9 @@ Public Class Navigate
 
     Private Sub cronbott_Click(sender As System.Object, e As System.EventArgs) Handles cronbott.Click
         Dim URLsVisitedstring As String = ""
-        Dim ternan As String = ""
         ' Each address gets its own line; with no entries the message box shows empty text.
         For Each sitename As String In URLsVisited
-            ternan = CType(sitename, String)
-            URLsVisitedstring = URLsVisitedstring + ternan + vbNewLine
+            URLsVisitedstring = URLsVisitedstring + sitename + vbNewLine
         Next
         MsgBox(URLsVisitedstring, MsgBoxStyle.Information, "Websites Visited")
     End Sub
